@@ -68,6 +68,7 @@ Public Class FuelLogForm
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim a, s, ext As String
+        Dim CSV, xml, html As Integer
         CSV = 1
         xml = 0
         html = 0
