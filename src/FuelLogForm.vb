@@ -14,11 +14,11 @@ Public Class FuelLogForm
 
     End Sub
 
-    Private Sub DataGridView2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGridView2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridViewX1.DataError
 
     End Sub
 
-    Private Sub DataGridView2_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub DataGridView2_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridViewX1.UserDeletedRow
         ' Writes the deletion to the database straight away instead of waiting for Save.
         Me.Sheet1_TableTableAdapter.Update(Me.SMiles1DataSet.Sheet1_Table)
     End Sub
@@ -35,7 +35,7 @@ Public Class FuelLogForm
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Distance is stop minus start, and consumption is liters per 100 km of that distance.
         ' Example: start 1000, stop 1500, 40 liters gives 500 km and 100 / 500 * 40 = 8. The text
         ' boxes are converted to numbers by the arithmetic itself, so non-numeric input throws
@@ -55,10 +55,11 @@ Public Class FuelLogForm
 
     End Sub
 
-    Private Sub BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Validate commits the edit still open in a bound control, so that UpdateAll also saves
-        ' the last value typed.
+    Private Sub BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sheet1_TableBindingNavigatorSaveItem.Click
+        ' Validate commits the edit still open in a bound control, and EndEdit the row still
+        ' pending (one added with the navigator), so that UpdateAll also saves them.
         Me.Validate()
+        Me.Sheet1_TableBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.SMiles1DataSet)
     End Sub
 
@@ -66,7 +67,7 @@ Public Class FuelLogForm
 
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Dim a, s, ext As String
         Dim CSV, xml, html As Integer
         CSV = 1

@@ -1,5 +1,5 @@
 ' Stand-in for DevComponents DotNetBar, a commercial control library that no registry serves:
-' each class the project names, on the nearest Windows Forms class, with nothing of its own.
+' each class the project names, on the nearest Windows Forms class.
 Namespace DevComponents.DotNetBar
     Public Class Office2007Form
         Inherits Form
@@ -25,6 +25,19 @@ End Namespace
 Namespace DevComponents.DotNetBar.Controls
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ' Mono's grid deletes the selected rows on the Delete key without raising UserDeletedRow,
+        ' which the program stores the deletion on; this raises it, as the grid does on Windows.
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            Dim rows As New List(Of DataGridViewRow)(SelectedRows.Cast(Of DataGridViewRow)())
+            Dim processed As Boolean = MyBase.ProcessDataGridViewKey(e)
+            If processed AndAlso e.KeyCode = Keys.Delete Then
+                For Each row As DataGridViewRow In rows
+                    OnUserDeletedRow(New DataGridViewRowEventArgs(row))
+                Next
+            End If
+            Return processed
+        End Function
     End Class
 
     Public Class ReflectionLabel

@@ -38,6 +38,79 @@ Public Class FuelLogFormTests
         Store("Golf", "Polo")
         Using form As FuelLogForm = Start()
             Assert.Equal({"Golf", "Polo"}, From row As DataRow In form.SMiles1DataSet.Sheet1_Table.Rows Select row("Car"))
+            Assert.Equal(2, form.DataGridViewX1.Rows.Count)
+            form.BindingNavigatorMoveNextItem.PerformClick()
+            Assert.Equal("Polo", form.CarTextBox.Text)
+            form.BindingNavigatorMovePreviousItem.PerformClick()
+            Assert.Equal("Golf", form.CarTextBox.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddStoresTheRecordWithDistanceAndConsumption()
+        Dim form As FuelLogForm = Start()
+        form.TabControl1.SelectedTab = form.TabControlPanel2
+        form.DatesTextBox.Text = "2026-01-05"
+        form.CarTextBox.Text = "Golf"
+        form.KM_StartTextBox.Text = "1000"
+        form.KM_StopTextBox.Text = "1500"
+        form.Liters_FillupTextBox.Text = "40"
+        form.Button2.PerformClick()
+        Assert.True(form.IsDisposed)
+        Assert.Equal({"2026-01-05", "Golf", "1000", "1500", "500", "40", "8"}, Query("SELECT * FROM Sheet1_Table").Rows(0).ItemArray.Skip(1).Select(Function(value) value.ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub AddWithNonNumericKmStoresNothing()
+        Using form As FuelLogForm = Start()
+            form.TabControl1.SelectedTab = form.TabControlPanel2
+            form.KM_StartTextBox.Text = "abc"
+            form.KM_StopTextBox.Text = "1500"
+            Assert.Throws(Of InvalidCastException)(Sub() form.Button2.PerformClick())
+        End Using
+        Assert.Equal(0, Query("SELECT * FROM Sheet1_Table").Rows.Count)
+    End Sub
+
+    Private Sub Type(ByVal grid As DataGridView, ByVal row As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(2)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub SaveStoresChangedAndAddedRows()
+        Store("Golf")
+        Using form As FuelLogForm = Start()
+            Type(form.DataGridViewX1, 0, "Audi")
+            form.BindingNavigatorAddNewItem.PerformClick()
+            Type(form.DataGridViewX1, 1, "Fiat")
+            form.Sheet1_TableBindingNavigatorSaveItem.PerformClick()
+            ' The added row took its number from the database, so a second change to it saves too.
+            Type(form.DataGridViewX1, 1, "Seat")
+            form.Sheet1_TableBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"Audi", "Seat"}, From row As DataRow In Query("SELECT Car FROM Sheet1_Table").Rows Select row("Car"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKeyRemovesTheRecordAtOnce()
+        Store("Golf", "Polo")
+        Using form As FuelLogForm = Start()
+            form.DataGridViewX1.Rows(0).Selected = True
+            ' The Delete key as the grid gets it from the keyboard (SendKeys needs a window manager).
+            GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DataGridViewX1, {New KeyEventArgs(Keys.Delete)})
+        End Using
+        Assert.Equal({"Polo"}, From row As DataRow In Query("SELECT Car FROM Sheet1_Table").Rows Select row("Car"))
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesHeadersAndEveryRecord()
+        Store("Golf", "Polo")
+        Using form As FuelLogForm = Start()
+            form.ToolStripButton4.PerformClick()
+        End Using
+        Assert.Equal({"No.,Date,Car,KM start,KM stop,KM total,Liters,L/100 km", "1,2026-01-05,Golf,1000,1500,500,40,8", "2,2026-01-05,Polo,1000,1500,500,40,8"}, IO.File.ReadAllLines("a.csv"))
+        IO.File.Delete("a.csv")
     End Sub
 End Class
