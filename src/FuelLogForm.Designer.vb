@@ -125,6 +125,7 @@ Partial Class FuelLogForm
         '
         Me.TabControl1.Controls.Add(Me.TabControlPanel1)
         Me.TabControl1.Controls.Add(Me.TabControlPanel2)
+        Me.TabControl1.Controls.Add(Me.TabControlPanel4)
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'TabControlPanel1
@@ -359,6 +360,16 @@ Partial Class FuelLogForm
         '
         Me.Button2.Location = New System.Drawing.Point(120, 239)
         Me.Button2.Text = "Add"
+        '
+        'TabControlPanel4
+        '
+        Me.TabControlPanel4.Controls.Add(Me.DataGridViewPrintControl1)
+        Me.TabControlPanel4.Text = "Print"
+        '
+        'DataGridViewPrintControl1
+        '
+        Me.DataGridViewPrintControl1.DataGridView = Me.DataGridViewX1
+        Me.DataGridViewPrintControl1.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'FuelLogForm
         '

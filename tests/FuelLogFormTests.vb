@@ -113,4 +113,29 @@ Public Class FuelLogFormTests
         Assert.Equal({"No.,Date,Car,KM start,KM stop,KM total,Liters,L/100 km", "1,2026-01-05,Golf,1000,1500,500,40,8", "2,2026-01-05,Polo,1000,1500,500,40,8"}, IO.File.ReadAllLines("a.csv"))
         IO.File.Delete("a.csv")
     End Sub
+
+    <Fact>
+    Public Sub PrintSendsEveryRecordToThePdfPrinterOnMorePages()
+        Store(Enumerable.Range(1, 60).Select(Function(number) "Car" & number).ToArray())
+        Dim folder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim before As String() = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
+        Using form As FuelLogForm = Start()
+            form.TabControl1.SelectedTab = form.TabControlPanel4
+            CType(form.DataGridViewPrintControl1.Controls(0), Button).PerformClick()
+        End Using
+        ' CUPS hands the job to the PDF printer in the background.
+        Dim text As String = ""
+        For attempt As Integer = 1 To 60
+            Threading.Thread.Sleep(500)
+            For Each pdf As String In If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.pdf").Except(before), {})
+                Dim reader As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+                text = reader.StandardOutput.ReadToEnd()
+            Next
+            If text.Contains("Car60") Then Exit For
+        Next
+        For Each expected As String In {"KM start", "KM stop", "KM total", "Liters", "L/100 km", "2026-01-05", "Car1 ", "1000", "1500", "Car60"}
+            Assert.Contains(expected, text)
+        Next
+        Assert.Equal(2, text.Split(ChrW(12)).Length - 1)
+    End Sub
 End Class
