@@ -28,7 +28,9 @@ Public Class SheetTableAdapter
             ' An added row takes the number that the database gave it, so that it can be changed later.
             AddHandler adapter.RowUpdated, Sub(sender, e)
                                                If e.StatementType = StatementType.Insert Then
-                                                   e.Row("Record_Number") = New SqliteCommand("SELECT last_insert_rowid()", connection).ExecuteScalar()
+                                                   Using lastId As New SqliteCommand("SELECT last_insert_rowid()", connection)
+                                                       e.Row("Record_Number") = lastId.ExecuteScalar()
+                                                   End Using
                                                End If
                                            End Sub
             adapter.Update(table)
