@@ -56,9 +56,11 @@ Public Class FuelLogForm
     End Sub
 
     Private Sub BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sheet1_TableBindingNavigatorSaveItem.Click
-        ' Validate commits the edit still open in a bound control, and EndEdit the row still
-        ' pending (one added with the navigator), so that UpdateAll also saves them.
+        ' Validate commits the edit still open in a bound control (Mono leaves it undone, so the
+        ' grid's cell is ended too), and EndEdit the row still pending (one added with the
+        ' navigator), so that UpdateAll also saves them.
         Me.Validate()
+        Me.DataGridViewX1.EndEdit()
         Me.Sheet1_TableBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.SMiles1DataSet)
     End Sub

@@ -75,7 +75,6 @@ Public Class FuelLogFormTests
         grid.CurrentCell = grid.Rows(row).Cells(2)
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
-        grid.EndEdit()
     End Sub
 
     <Fact>
