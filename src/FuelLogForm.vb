@@ -75,7 +75,7 @@ Public Class FuelLogForm
         CSV = 1
         xml = 0
         html = 0
-        DataGridViewExportControl1.ExportToPrint(Me.DataGridViewX1, "a", a, ext, s).ToString()
+        DataGridViewExportControl1.ExportToPrint(Me.DataGridViewX1, "a", a, ext, s)
         a = ""
         ext = ""
         s = ""
