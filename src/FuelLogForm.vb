@@ -71,14 +71,7 @@ Public Class FuelLogForm
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Dim a, s, ext As String
-        Dim CSV, xml, html As Integer
-        CSV = 1
-        xml = 0
-        html = 0
         DataGridViewExportControl1.ExportToPrint(Me.DataGridViewX1, "a", a, ext, s)
-        a = ""
-        ext = ""
-        s = ""
     End Sub
 
     Private Sub DatesTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
